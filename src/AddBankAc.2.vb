@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Partial Public Class AddBankAc
     Inherits Form
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         TextBox30.Text = TextBox29.Text
         txtName.Text = TextBox75.Text
         txtP.Text = TextBox76.Text

@@ -1,7 +1,15 @@
 Partial Public Class AddBankAc
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub AddBankAc_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.SdnwqiTableAdapter.Fill(Me.BVFngDataSet.Sdnwqi)
+        Me.BOCDTableAdapter.Fill(Me.BVFngDataSet.BOCD)
+        Me.VCFSTableAdapter.Fill(Me.BVFngDataSet.VCFS)
+        Me.GPT1257jwpsenTableAdapter.Fill(Me.BVFngDataSet.GPT1257jwpsen)
+        SdnwqiBindingSource.AddNew()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         If (TextBox30.Text = "") = False Then
             EfbwefTextBox.Text = TextBox30.Text
 

@@ -1,7 +1,13 @@
 Partial Public Class CreateSecProfile
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CreateSecProfile_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.BOCDTableAdapter.Fill(Me.BVFngDataSet.BOCD)
+        Me.VCFSTableAdapter.Fill(Me.BVFngDataSet.VCFS)
+        Me.GPT1257jwpsenTableAdapter.Fill(Me.BVFngDataSet.GPT1257jwpsen)
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim na, nb, nc, nd As String
         Dim za, zb, zc As Double
         Dim xa As Integer

@@ -1,7 +1,13 @@
 Partial Public Class CreateUser
     Inherits Form
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub CreateUser_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.BOCDTableAdapter.Fill(Me.BVFngDataSet.BOCD)
+        Me.VCFSTableAdapter.Fill(Me.BVFngDataSet.VCFS)
+        Me.GPT1257jwpsenTableAdapter.Fill(Me.BVFngDataSet.GPT1257jwpsen)
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
 
         Dim nameLeft As Double 'name length
         Dim e1 As Integer

@@ -5,6 +5,20 @@ Partial Class ForgotPwd
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'A plain screen: the first commit holds no code for ForgotPwd.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        '
+        'ForgotPwd
+        '
+        Me.ClientSize = New System.Drawing.Size(414, 284)
+        Me.Name = "ForgotPwd"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "ForgotPwd"
+    End Sub
+
     Friend WithEvents BVFngDataSet As eDiary4U.BVFngDataSet
     Friend WithEvents BOCDBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents BOCDTableAdapter As eDiary4U.BVFngDataSetTableAdapters.BOCDTableAdapter

@@ -1,0 +1,11 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class ImpContacts
+
+    Private Sub ImpContacts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.GPT1257jwpsenTableAdapter.Fill(Me.BVFngDataSet.GPT1257jwpsen)
+        Me.DJTooP279LKTableAdapter.Fill(Me.BVFngDataSet.DJTooP279LK)
+        Me.NOGDcgw_TableAdapter.Fill(Me.BVFngDataSet.NOGDcgw_)
+        Me.GDggTableAdapter.Fill(Me.BVFngDataSet.GDgg)
+        Me.OhfeiTableAdapter.Fill(Me.BVFngDataSet.Ohfei)
+    End Sub
+End Class

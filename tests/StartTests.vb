@@ -1,0 +1,58 @@
+''' <summary>The start (My.MyApplication), Form3's links and ImpContacts.</summary>
+Public Class StartTests
+    Implements IDisposable
+
+    Public Sub New()
+        UseNewDatabase()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAllForms()
+    End Sub
+
+    ''' <summary>Starts the program with the arguments and returns the forms open at each tick, doing each step.</summary>
+    Private Function Run(args As String(), ParamArray steps As Action()) As List(Of String)
+        Dim seen As New List(Of String)
+        Using timer As New Timer With {.Interval = 300}
+            AddHandler timer.Tick, Sub()
+                                       seen.Add(String.Join(",", OpenFormNames()))
+                                       If seen.Count <= steps.Length Then steps(seen.Count - 1)() Else CloseAllForms()
+                                   End Sub
+            timer.Start()
+            Call New eDiary4U.My.MyApplication().Run(args)
+        End Using
+        Return seen
+    End Function
+
+    Private Shared Function OpenForm(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().Single()
+    End Function
+
+    <Fact>
+    Public Sub Start_ShowsForm3_WhoseCreateUserLinkOpensCreateUserAndTheProgramGoesOn()
+        Dim seen = Run({}, Sub() ClickLabel(OpenForm(Of eDiary4U.Form3)().Label4))
+        Assert.Equal({"Form3", "CreateUser"}, seen)
+    End Sub
+
+    <Fact>
+    Public Sub ForgotPasswordLink_OpensForgotPwd()
+        Dim seen = Run({}, Sub() ClickLabel(OpenForm(Of eDiary4U.Form3)().Label2))
+        Assert.Equal({"Form3", "ForgotPwd"}, seen)
+    End Sub
+
+    <Fact>
+    Public Sub Start_WithAFormName_OpensIt_ImpContactsListsTheUsersWithItsImages()
+        CreateUserFromForm3("firstuser", "password1")
+        CreateUserFromForm3("seconduser", "password2")
+        CloseAllForms()
+        Dim users = 0, images = 0
+        Dim seen = Run({"ImpContacts"}, Sub()
+                                            Dim form = OpenForm(Of eDiary4U.ImpContacts)()
+                                            users = Math.Min(form.ComboBox1.Items.Count, form.ComboBox23.Items.Count)
+                                            images = {form.PictureBox1, form.PictureBox2, form.PictureBox3}.Count(Function(p) p.Image IsNot Nothing)
+                                        End Sub)
+        Assert.Equal("ImpContacts", seen(0))
+        Assert.Equal(2, users)
+        Assert.Equal(3, images)
+    End Sub
+End Class
