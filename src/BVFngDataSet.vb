@@ -24,7 +24,7 @@ Public Class BVFngDataSet
     End Sub
 
     ''' <summary>Adds a table from "name:type name ..." (type int, date or, left out, text); a first column whose
-    ''' name ends in ID is the key, numbered by the DataSet.</summary>
+    ''' name ends in ID is the key, numbered by the DataSet from 1.</summary>
     Private Sub AddTable(tableName As String, columns As String)
         Dim table = Tables.Add(tableName)
         For Each spec In columns.Split(" "c)
@@ -35,6 +35,7 @@ Public Class BVFngDataSet
         Dim first = table.Columns(0)
         If first.ColumnName.EndsWith("ID") Then
             first.AutoIncrement = True
+            first.AutoIncrementSeed = 1
             table.PrimaryKey = {first}
         End If
     End Sub
