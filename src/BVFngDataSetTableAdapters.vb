@@ -120,7 +120,6 @@ Namespace BVFngDataSetTableAdapters
 
         Public Enum UpdateOrderOption
             InsertUpdateDelete = 0
-            UpdateInsertDelete = 1
         End Enum
 
         Public Property BackupDataSetBeforeUpdate As Boolean
