@@ -1737,7 +1737,7 @@ Partial Class ImpContacts
         '
         'DateTimePicker1
         '
-        Me.DateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.OhfeiBindingSource, "bvffdfb", True))
+        Me.DateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.OhfeiBindingSource, "bvffdfb", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.DateTimePicker1.Location = New System.Drawing.Point(422, 326)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Size = New System.Drawing.Size(200, 20)
@@ -1809,7 +1809,7 @@ Partial Class ImpContacts
         '
         'DateTimePicker2
         '
-        Me.DateTimePicker2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NOGDcgw_BindingSource, "ExamDate", True))
+        Me.DateTimePicker2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NOGDcgw_BindingSource, "ExamDate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.DateTimePicker2.Location = New System.Drawing.Point(97, 232)
         Me.DateTimePicker2.Name = "DateTimePicker2"
         Me.DateTimePicker2.Size = New System.Drawing.Size(200, 20)
@@ -1865,7 +1865,7 @@ Partial Class ImpContacts
         '
         'DateTimePicker3
         '
-        Me.DateTimePicker3.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NOGDcgw_BindingSource, "fhbe", True))
+        Me.DateTimePicker3.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NOGDcgw_BindingSource, "fhbe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.DateTimePicker3.Location = New System.Drawing.Point(97, 414)
         Me.DateTimePicker3.Name = "DateTimePicker3"
         Me.DateTimePicker3.Size = New System.Drawing.Size(200, 20)
@@ -2263,7 +2263,7 @@ Partial Class ImpContacts
         '
         'BvffdfbDateTimePicker
         '
-        Me.BvffdfbDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.OhfeiBindingSource, "bvffdfb", True))
+        Me.BvffdfbDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.OhfeiBindingSource, "bvffdfb", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.BvffdfbDateTimePicker.Location = New System.Drawing.Point(422, 326)
         Me.BvffdfbDateTimePicker.Name = "BvffdfbDateTimePicker"
         Me.BvffdfbDateTimePicker.Size = New System.Drawing.Size(200, 20)
@@ -2335,7 +2335,7 @@ Partial Class ImpContacts
         '
         'ExamDateDateTimePicker
         '
-        Me.ExamDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NOGDcgw_BindingSource, "ExamDate", True))
+        Me.ExamDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NOGDcgw_BindingSource, "ExamDate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.ExamDateDateTimePicker.Location = New System.Drawing.Point(97, 232)
         Me.ExamDateDateTimePicker.Name = "ExamDateDateTimePicker"
         Me.ExamDateDateTimePicker.Size = New System.Drawing.Size(200, 20)
@@ -2391,7 +2391,7 @@ Partial Class ImpContacts
         '
         'FhbeDateTimePicker
         '
-        Me.FhbeDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NOGDcgw_BindingSource, "fhbe", True))
+        Me.FhbeDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NOGDcgw_BindingSource, "fhbe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.FhbeDateTimePicker.Location = New System.Drawing.Point(97, 414)
         Me.FhbeDateTimePicker.Name = "FhbeDateTimePicker"
         Me.FhbeDateTimePicker.Size = New System.Drawing.Size(200, 20)

@@ -7,5 +7,9 @@ Partial Public Class ImpContacts
         Me.NOGDcgw_TableAdapter.Fill(Me.BVFngDataSet.NOGDcgw_)
         Me.GDggTableAdapter.Fill(Me.BVFngDataSet.GDgg)
         Me.OhfeiTableAdapter.Fill(Me.BVFngDataSet.Ohfei)
+        If Me.GPT1257jwpsenBindingSource.Count > 0 Then Me.INPSmcdBindingSource.DataMember = "INPSmcd"
+        If Me.INPSmcdBindingSource.Count > 0 Then Me.VdbjkBindingSource.DataMember = "vdbjk"
+        If Me.INPSmcdBindingSource.Count = 0 Then Me.ComboBox20.Text = ""
+        If Me.VdbjkBindingSource.Count = 0 Then Me.ComboBox21.Text = ""
     End Sub
 End Class

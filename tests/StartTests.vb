@@ -10,13 +10,13 @@ Public Class StartTests
         CloseAllForms()
     End Sub
 
-    ''' <summary>Starts the program with the arguments and returns the forms open at each tick, doing each step.</summary>
+    ''' <summary>Starts the program with the arguments and returns the forms open at each tick, doing each step, then closing all (once).</summary>
     Private Function Run(args As String(), ParamArray steps As Action()) As List(Of String)
         Dim seen As New List(Of String)
         Using timer As New Timer With {.Interval = 300}
             AddHandler timer.Tick, Sub()
                                        seen.Add(String.Join(",", OpenFormNames()))
-                                       If seen.Count <= steps.Length Then steps(seen.Count - 1)() Else CloseAllForms()
+                                       If seen.Count <= steps.Length Then steps(seen.Count - 1)() Else If seen.Count = steps.Length + 1 Then CloseAllForms() Else Application.ExitThread()
                                    End Sub
             timer.Start()
             Call New eDiary4U.My.MyApplication().Run(args)
@@ -41,18 +41,25 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub Start_WithAFormName_OpensIt_ImpContactsListsTheUsersWithItsImages()
+    Public Sub Start_WithAFormName_OpensIt_ImpContactsListsTheUsersAndTheirGroupsWithItsImages()
+        Dim users = 0, images = 0, groups As String() = Nothing
+        Dim look = Sub()
+                       Dim form = OpenForm(Of eDiary4U.ImpContacts)()
+                       users = Math.Min(form.ComboBox1.Items.Count, form.ComboBox23.Items.Count)
+                       images = {form.PictureBox1, form.PictureBox2, form.PictureBox3}.Count(Function(p) p.Image IsNot Nothing)
+                       groups = {form.ComboBox20, form.ComboBox21}.Select(Function(c) c.Items.Count & c.Text).ToArray()
+                   End Sub
+        Assert.Equal({"ImpContacts", "ImpContacts"}, Run({"ImpContacts"}, look))
         CreateUserFromForm3("firstuser", "password1")
         CreateUserFromForm3("seconduser", "password2")
         CloseAllForms()
-        Dim users = 0, images = 0
-        Dim seen = Run({"ImpContacts"}, Sub()
-                                            Dim form = OpenForm(Of eDiary4U.ImpContacts)()
-                                            users = Math.Min(form.ComboBox1.Items.Count, form.ComboBox23.Items.Count)
-                                            images = {form.PictureBox1, form.PictureBox2, form.PictureBox3}.Count(Function(p) p.Image IsNot Nothing)
-                                        End Sub)
-        Assert.Equal("ImpContacts", seen(0))
+        Run({"ImpContacts"}, look)
         Assert.Equal(2, users)
         Assert.Equal(3, images)
+        Assert.Equal({"0", "0"}, groups)
+        Query("INSERT INTO DJTooP279LK (VENqsalID, Option1, KBIPGP54fen) VALUES (1, 'Family', 2)")
+        Query("INSERT INTO ""NOGDcgw "" (jfbefnckd, cdjhi) VALUES (1, 'Cousins')")
+        Assert.Equal({"ImpContacts", "ImpContacts"}, Run({"ImpContacts"}, look))
+        Assert.Equal({"1Family", "1Cousins"}, groups)
     End Sub
 End Class
