@@ -41,25 +41,38 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub Start_WithAFormName_OpensIt_ImpContactsListsTheUsersAndTheirGroupsWithItsImages()
-        Dim users = 0, images = 0, groups As String() = Nothing
-        Dim look = Sub()
-                       Dim form = OpenForm(Of eDiary4U.ImpContacts)()
-                       users = Math.Min(form.ComboBox1.Items.Count, form.ComboBox23.Items.Count)
-                       images = {form.PictureBox1, form.PictureBox2, form.PictureBox3}.Count(Function(p) p.Image IsNot Nothing)
-                       groups = {form.ComboBox20, form.ComboBox21}.Select(Function(c) c.Items.Count & c.Text).ToArray()
-                   End Sub
-        Assert.Equal({"ImpContacts", "ImpContacts"}, Run({"ImpContacts"}, look))
+    Public Sub Start_WithAFormName_OpensIt_ImpContactsListsTheUsersAndTheGroupsOfThePickedUser()
+        Dim users = 0, images = 0, groups As New List(Of String)
+        ' Picks item index of the users' (or the groups') combo box, where index is not -1, and notes both group combo boxes.
+        Dim pick = Function(index As Integer, box As String) As Action
+                       Return Sub()
+                                  Dim form = OpenForm(Of eDiary4U.ImpContacts)()
+                                  users = Math.Min(form.ComboBox1.Items.Count, form.ComboBox23.Items.Count)
+                                  images = {form.PictureBox1, form.PictureBox2, form.PictureBox3}.Count(Function(p) p.Image IsNot Nothing)
+                                  If index >= 0 Then CType(form.Controls.Find(box, True).Single(), ComboBox).SelectedIndex = index
+                                  groups.Add(String.Join(" ", {form.ComboBox20, form.ComboBox21}.Select(Function(c) c.Items.Count & c.Text)))
+                              End Sub
+                   End Function
+        Dim alice = pick(0, "ComboBox28"), bob = pick(1, "ComboBox28"), opened = pick(-1, "")
+        Assert.Equal({"ImpContacts", "ImpContacts"}, Run({"ImpContacts"}, opened))
+        Assert.Equal({"0 0"}, groups)
         CreateUserFromForm3("firstuser", "password1")
         CreateUserFromForm3("seconduser", "password2")
         CloseAllForms()
-        Run({"ImpContacts"}, look)
+        groups.Clear()
+        Run({"ImpContacts"}, opened, bob, alice)
         Assert.Equal(2, users)
         Assert.Equal(3, images)
-        Assert.Equal({"0", "0"}, groups)
-        Query("INSERT INTO DJTooP279LK (VENqsalID, Option1, KBIPGP54fen) VALUES (1, 'Family', 2)")
-        Query("INSERT INTO ""NOGDcgw "" (jfbefnckd, cdjhi) VALUES (1, 'Cousins')")
-        Assert.Equal({"ImpContacts", "ImpContacts"}, Run({"ImpContacts"}, look))
-        Assert.Equal({"1Family", "1Cousins"}, groups)
+        Assert.Equal({"0 0", "0 0", "0 0"}, groups)
+        Query("INSERT INTO DJTooP279LK (VENqsalID, Option1, KBIPGP54fen) VALUES (3, 'Club', 3)")
+        Query("INSERT INTO ""NOGDcgw "" (jfbefnckd, cdjhi) VALUES (3, 'Chess')")
+        groups.Clear()
+        Assert.Equal(Enumerable.Repeat("ImpContacts", 4), Run({"ImpContacts"}, opened, bob, alice))
+        Assert.Equal({"0 0", "1Club 1Chess", "0 0"}, groups)
+        Query("INSERT INTO DJTooP279LK (VENqsalID, Option1, KBIPGP54fen) VALUES (1, 'Family', 2), (2, 'Work', 2)")
+        Query("INSERT INTO ""NOGDcgw "" (jfbefnckd, cdjhi) VALUES (1, 'Cousins'), (1, 'Uncles'), (2, 'Office')")
+        groups.Clear()
+        Assert.Equal(Enumerable.Repeat("ImpContacts", 5), Run({"ImpContacts"}, opened, pick(1, "ComboBox20"), bob, alice))
+        Assert.Equal({"2Family 2Cousins", "2Work 1Office", "1Club 1Chess", "2Family 2Cousins"}, groups)
     End Sub
 End Class
