@@ -60,7 +60,7 @@ Public Class StartTests
         CreateUserFromForm3("seconduser", "password2")
         CloseAllForms()
         groups.Clear()
-        Run({"ImpContacts"}, opened, bob, alice)
+        Assert.Equal(Enumerable.Repeat("ImpContacts", 4), Run({"ImpContacts"}, opened, bob, alice))
         Assert.Equal(2, users)
         Assert.Equal(3, images)
         Assert.Equal({"0 0", "0 0", "0 0"}, groups)
