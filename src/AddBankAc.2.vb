@@ -15,6 +15,10 @@ Partial Public Class AddBankAc
                 TextBox73.Text = "9475"
                 Logefg5egTextBox.Text = "None"
             End If
+            If TextBox73.TextLength < 4 Then
+                MsgBox("PIN should be at least 4 characters")
+                Exit Sub
+            End If
 
 
             Dim remainder As Integer
@@ -47,6 +51,11 @@ Partial Public Class AddBankAc
             Dim uyt As Integer
             uyt = Integer.Parse(yu)
 
+            For Each box As TextBox In {TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, TextBox6, TextBox7, TextBox8, TextBox9, TextBox10,
+                                        TextBox51, TextBox52, TextBox53, TextBox54, TextBox55, TextBox56, TextBox57, TextBox58, TextBox59, TextBox60,
+                                        TextBox61, TextBox62, TextBox63, TextBox64, TextBox65, TextBox66, TextBox67, TextBox68, TextBox69, TextBox70}
+                box.Text = ""
+            Next
             If max <> 0.0 Then
                 TextBox1.Text = txtName.Text(0)
                 max = max - 1

@@ -23,6 +23,10 @@ Partial Public Class AddBankAc
                         Logefg5egTextBox.Text = "None"
 
                     End If
+                    If TextBox73.TextLength < 4 Then
+                        MsgBox("PIN should be at least 4 characters")
+                        Exit Sub
+                    End If
                     Dim x As Integer
                     Dim jjj As String
                     Dim sp As String
@@ -88,6 +92,11 @@ Partial Public Class AddBankAc
 
 
                     Dim y1 As Integer = Integer.Parse(Dhek78bnIDTextBox.Text)
+                    For Each box As TextBox In {TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, TextBox6, TextBox7, TextBox8, TextBox9, TextBox10,
+                                                TextBox51, TextBox52, TextBox53, TextBox54, TextBox55, TextBox56, TextBox57, TextBox58, TextBox59, TextBox60,
+                                                TextBox61, TextBox62, TextBox63, TextBox64, TextBox65, TextBox66, TextBox67, TextBox68, TextBox69, TextBox70}
+                        box.Text = ""
+                    Next
                     ''genralisation to 10
                     If i <> 0 Then
                         TextBox1.Text = txtName.Text.Chars(0)

@@ -643,6 +643,10 @@ Partial Public Class CreateSecProfile
 
                     If Me.TextBox54.Text <> "" Then
                         Me.ComboBox1.Text = Me.TextBox54.Text
+                        xf2 = Integer.Parse(Me.VevieTextBox.Text)
+                        xg2 = xf2 / 3
+                        nh2 = Me.ComboBox1.SelectedValue.ToString
+                        nb3 = nh2.Chars(xg2)
                         xe2 = Integer.Parse(Me.DidhvidTextBox.Text)
                         Me.ComboBox2.Text = nb3
                         xq2 = Integer.Parse(Me.DidhvidTextBox.Text)

@@ -93,6 +93,11 @@ Partial Public Class CreateUser
                                 Dim userId As Integer = Integer.Parse(Dhek78bnIDTextBox.Text)
 
 
+                                For Each box As TextBox In {TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, TextBox6, TextBox7, TextBox8, TextBox9, TextBox10,
+                                                            TextBox51, TextBox52, TextBox53, TextBox54, TextBox55, TextBox56, TextBox57, TextBox58, TextBox59, TextBox60,
+                                                            TextBox61, TextBox62, TextBox63, TextBox64, TextBox65, TextBox66, TextBox67, TextBox68, TextBox69, TextBox70}
+                                    box.Text = ""
+                                Next
                                 If (nameLeft <> 0) Then
                                     TextBox1.Text = txtName.Text.Chars(0)
                                     nameLeft = nameLeft - 1
@@ -639,6 +644,10 @@ Partial Public Class CreateUser
                                     If Me.TextBox54.Text <> "" Then
 
                                         Me.ComboBox1.Text = Me.TextBox54.Text
+                                        Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
+                                        Dim keyIndex As Integer = keyNumber / 3
+                                        mappedValue = Me.ComboBox1.SelectedValue.ToString
+                                        sb = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Me.ComboBox2.Text = sb
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
@@ -976,6 +985,9 @@ Partial Public Class CreateUser
 
                                     End If
                                 Else
+                                    GPT1257jwpsenBindingSource.CancelEdit()
+                                    VCFSBindingSource.CancelEdit()
+                                    BVFngDataSet.RejectChanges()
                                     MsgBox("Username is not available. Please choose another username")
                                 End If
 

@@ -18,9 +18,11 @@ Public Class AddBankAcTests
         CloseAllForms()
     End Sub
 
-    Private Function SaveBank(bankName As String, Optional confirmation As String = "bankpass1", Optional profileConfirmation As String = "profile9") As List(Of String)
+    Private Function SaveBank(bankName As String, Optional confirmation As String = "bankpass1", Optional profileConfirmation As String = "profile9",
+                              Optional holder As String = "Alice Smith", Optional pin As String = "") As List(Of String)
         form.TextBox30.Text = bankName
-        form.txtName.Text = "Alice Smith"
+        form.txtName.Text = holder
+        form.TextBox73.Text = pin
         form.txtP.Text = "bankpass1"
         form.TextBox71.Text = confirmation
         form.TextBox72.Text = "profile9"
@@ -52,10 +54,11 @@ Public Class AddBankAcTests
         Dim afterFirst = Count(Encoded)
         Assert.True(afterFirst > before)
 
-        Assert.Equal({"Bank detail were saved successfully"}, SaveBank("City Bank"))
+        ' a holder name two characters shorter (8, where the first gave its first 10) saves two name rows fewer
+        Assert.Equal({"Bank detail were saved successfully"}, SaveBank("City Bank", holder:="Al Smith"))
         Assert.Equal({"State Bank|1|2|None", "City Bank|1|2|None"}, Rows(Accounts))
         Assert.Equal(2L, Count("SELECT count(*) FROM VCFS WHERE veggvd = 'dsbdshfvdshfvcsdffdfdf'"))
-        Assert.Equal(afterFirst - before, Count(Encoded) - afterFirst)
+        Assert.Equal(afterFirst - before - 2, Count(Encoded) - afterFirst)
     End Sub
 
     <Fact>
@@ -74,7 +77,10 @@ Public Class AddBankAcTests
         Assert.Equal({"Please enter bank name"}, SaveBank(""))
         Assert.Equal({"Password did not match with the above"}, SaveBank("State Bank", confirmation:="bankpass2"))
         Assert.Equal({"Pofile passwod did not match"}, SaveBank("State Bank", profileConfirmation:="profile8"))
+        Assert.Equal({"PIN should be at least 4 characters"}, SaveBank("State Bank", pin:="123"))
         Assert.Equal({"Password did not match with the above"}, SaveWeb("webpass2"))
+        form.TextBox73.Text = "12"
+        Assert.Equal({"PIN should be at least 4 characters"}, SaveWeb("webpass1"))
         Assert.Empty(Rows(Accounts))
         Assert.Equal(before, Count(Encoded))
         Assert.False(form.PictureBox2.Visible)

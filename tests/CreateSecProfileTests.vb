@@ -41,6 +41,7 @@ Public Class CreateSecProfileTests
         Assert.Equal("vhdvhvhdvhdcjbjbdv", rows(10)("veggvd"))
         Assert.Equal("GSteogivbfvvdivs", rows(11)("veggvd"))
         Assert.Matches("^!\*\^D\*Ehv9\.2343\.\?##bfg.{10}\*E%%%%56!5\*&\($", CStr(rows(11)("vfvf")))
+        AssertEachPasswordRowMapsItsCharacter(rows, "hunter22")
     End Sub
 
     <Fact>

@@ -30,6 +30,7 @@ Public Class CreateUserTests
         Assert.Equal("GSteogivbfvvdivs", rows(11)("veggvd"))
         Assert.Matches("^!\*\^D\*Ehv9\.2343\.\?##bfg.{10}\*E%%%%56!5\*&\($", CStr(rows(11)("vfvf")))
         Assert.Equal({"626", "1278"}, rows.Select(Function(r) CStr(r("bqetbdf"))).Distinct())
+        AssertEachPasswordRowMapsItsCharacter(rows, "secret99")
     End Sub
 
     <Fact>
@@ -47,5 +48,13 @@ Public Class CreateUserTests
         Assert.Equal({"Username is not available. Please choose another username"}, CreateUserFromForm3("alice123", "other999"))
         Assert.Equal(1L, Count("SELECT count(*) FROM GPT1257jwpsen"))
         Assert.Equal(saved, Query(Encoded).Rows.Count)
+
+        ' a shorter, free user name on the same screen is saved alone, with none of the refused try's rows
+        eDiary4U.My.MyProject.Forms.CreateUser.txtName.Text = "bob4567"
+        Assert.Empty(Click(eDiary4U.My.MyProject.Forms.CreateUser.Button5))
+        Assert.Equal(2L, Count("SELECT count(*) FROM GPT1257jwpsen"))
+        Dim rows = Query(Encoded).Rows.Cast(Of DataRow)().Skip(saved).ToList()
+        Assert.Equal(17, rows.Count)
+        Assert.Equal(String.Concat(rows.Take(7).Select(Function(r) r("vfvf"))), rows(9)("vfvf"))
     End Sub
 End Class

@@ -60,6 +60,15 @@ Module Ui
         Return Click(form.Button5)
     End Function
 
+    ''' <summary>Checks that each of the 8 password rows (rows 8, 9 and 12 on) holds the lookup mapping of its own character.</summary>
+    Sub AssertEachPasswordRowMapsItsCharacter(rows As List(Of DataRow), password As String)
+        Dim mappings = Query("SELECT ebbdne, bteidbj FROM VCFS WHERE ebbdne IS NOT NULL").Rows.Cast(Of DataRow)().ToDictionary(Function(r) CStr(r(0)), Function(r) CStr(r(1)))
+        Dim passwordRows = rows.Skip(8).Take(2).Concat(rows.Skip(12).Take(6)).ToList()
+        For i = 0 To 7
+            Assert.Contains(mappings(password(i)) & "fdhjhfjgh", CStr(passwordRows(i)("vfvf")))
+        Next
+    End Sub
+
     Function Query(sql As String) As DataTable
         Dim table As New DataTable()
         Using connection As New SqliteConnection(eDiary4U.My.MySettings.Default.BVFngConnectionString),
