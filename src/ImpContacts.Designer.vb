@@ -335,8 +335,8 @@ Partial Public Class ImpContacts
         Me.Panel28.SuspendLayout()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        InitializeComponentPart2()
-        InitializeComponentPart3()
+        InitializeFields()
+        InitializeHelperPanels()
 
     End Sub
 End Class

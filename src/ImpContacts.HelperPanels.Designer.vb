@@ -2,7 +2,7 @@ Partial Class ImpContacts
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeHelperPanels()
 
         pnlCon.Controls.Add(TextBox96)
         pnlCon.Location = New System.Drawing.Point(17, 20)

@@ -5,7 +5,7 @@ Partial Class ImpContacts
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeFields()
         Dim BjcbjbfjLabel As System.Windows.Forms.Label
         Dim Label20 As System.Windows.Forms.Label
         Dim Label21 As System.Windows.Forms.Label
