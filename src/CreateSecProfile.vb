@@ -8,34 +8,10 @@ Partial Public Class CreateSecProfile
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Dim na, nb, nc, nd As String
-        Dim za, zb, zc As Double
-        Dim xa As Integer
-        Dim xb As Integer
-        Dim xc As Integer
-        Dim xd As Integer
-        Dim xe As Integer
-        Dim xf As Integer
-        Dim xg As Integer
-        Dim xh As Integer
-        Dim xi As Integer
-        Dim xj As Integer
-        Dim xk As Integer
-        Dim xl As Integer
-        Dim xm As Integer
-        Dim xn As Integer
-        Dim xo As Integer
-        Dim xp As Integer
-        Dim xq As Integer
-        Dim xr As Integer
-        Dim xs As Integer
-        Dim xt As Integer
-        Dim xu As Integer
-        Dim xv As Integer
-        Dim xw As Integer
-        Dim xx As Integer
-        Dim xy As Integer
-        Dim xz As Integer
+        Dim joined, encodedMobile As String
+        Dim nameLeft, passwordLeft, mobileLength As Double
+        Dim index As Integer
+        Dim userId As Integer
         Dim x1a As Integer = 1
         Dim x1b As Integer = 1
         Dim x1c As Integer = 1
@@ -66,166 +42,159 @@ Partial Public Class CreateSecProfile
         Dim x2b As Integer = 1
         Dim x2c As Integer = 1
         Dim x2d As Integer = 1
-        Dim nb1, nb2 As String
-        Dim xc1 As Integer
-        Dim xd2 As Integer
+        Dim encodedName As String
         Dim xe2 As Integer
-        Dim nd2 As String
         Dim xf2 As Integer
         Dim xg2 As Integer
         Dim nh2 As String
-        Dim xi2 As Integer
         Dim xq2 As Integer
-        Dim xj2 As Integer
-        Dim nf2 As String
-        Dim xk2, xl2, xm2, xn2, xo2, xp2, pp2, xr2, xs2 As Integer
-        Dim xt2 As Integer
-        Dim xu2 As Integer
-        Dim nv2 As String
-        Dim nw2 As String
-        Dim nx2 As String
+        Dim number As Integer
+        Dim currentChar As String
+        Dim scaledNumber As Integer
+        Dim mobileMap As String
+        Dim mappedMobileChar As String
         Dim nxc2 As String
         Dim xy2 As Integer
         If Me.txtP.TextLength > 5 Then
             If Me.txtName.TextLength > 5 Then
                 If Me.TextBox71.Text = Me.txtP.Text Then
                     Me.ComboBox6.Text = "Active"
-                    za = Me.txtName.TextLength()
-                    zb = Me.txtP.TextLength()
-                    zc = Me.TextBox72.TextLength()
+                    nameLeft = Me.txtName.TextLength()
+                    passwordLeft = Me.txtP.TextLength()
+                    mobileLength = Me.TextBox72.TextLength()
 
-                    If zc < 6 Then
-                        Dim hgg As String = Me.TextBox72.Text & "tthsvcvajv"
-                        Me.TextBox72.Text = hgg.Substring(0, 8)
-                        zc = 8
+                    If mobileLength < 6 Then
+                        Dim paddedMobile As String = Me.TextBox72.Text & "tthsvcvajv"
+                        Me.TextBox72.Text = paddedMobile.Substring(0, 8)
+                        mobileLength = 8
                     End If
-                    Me.BjvbjbfdjgTextBox.Text = zb * 325
-                    Me.BjcbjbfjTextBox.Text = zc * 916
+                    Me.BjvbjbfdjgTextBox.Text = passwordLeft * 325
+                    Me.BjcbjbfjTextBox.Text = mobileLength * 916
                     Me.Validate()
                     Me.GPT1257jwpsenBindingSource.EndEdit()
                     Me.GPT1257jwpsenTableAdapter.Update(Me.BVFngDataSet.GPT1257jwpsen)
-                    xy = Integer.Parse(Me.Dhek78bnIDTextBox.Text)
-                    If za <> 0 Then
+                    userId = Integer.Parse(Me.Dhek78bnIDTextBox.Text)
+                    If nameLeft <> 0 Then
                         Me.TextBox1.Text = Me.txtName.Text(0)
-                        za -= 1
+                        nameLeft -= 1
                     End If
-                    If za <> 0 Then
+                    If nameLeft <> 0 Then
                         Me.TextBox2.Text = Me.txtName.Text(1)
-                        za -= 1
+                        nameLeft -= 1
                     End If
-                    If za <> 0 Then
+                    If nameLeft <> 0 Then
                         Me.TextBox3.Text = Me.txtName.Text(2)
-                        za -= 1
+                        nameLeft -= 1
                     End If
-                    If za <> 0 Then
+                    If nameLeft <> 0 Then
                         Me.TextBox4.Text = Me.txtName.Text(3)
-                        za -= 1
+                        nameLeft -= 1
                     End If
-                    If za <> 0 Then
+                    If nameLeft <> 0 Then
                         Me.TextBox5.Text = Me.txtName.Text(4)
-                        za -= 1
+                        nameLeft -= 1
                     End If
-                    If za <> 0 Then
+                    If nameLeft <> 0 Then
                         Me.TextBox6.Text = Me.txtName.Text(5)
-                        za -= 1
+                        nameLeft -= 1
                     End If
-                    If za <> 0 Then
+                    If nameLeft <> 0 Then
                         Me.TextBox7.Text = Me.txtName.Text(6)
-                        za -= 1
+                        nameLeft -= 1
                     End If
-                    If za <> 0 Then
+                    If nameLeft <> 0 Then
                         Me.TextBox8.Text = Me.txtName.Text(7)
-                        za -= 1
+                        nameLeft -= 1
                     End If
-                    If za <> 0 Then
+                    If nameLeft <> 0 Then
                         Me.TextBox9.Text = Me.txtName.Text(8)
-                        za -= 1
+                        nameLeft -= 1
                     End If
-                    If za <> 0 Then
+                    If nameLeft <> 0 Then
                         Me.TextBox10.Text = Me.txtName.Text(9)
-                        za -= 1
+                        nameLeft -= 1
                     End If
 
-                    zb = Me.txtP.TextLength()
-                    If zb <> 0 Then
+                    passwordLeft = Me.txtP.TextLength()
+                    If passwordLeft <> 0 Then
                         Me.TextBox51.Text = Me.txtP.Text(0)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox52.Text = Me.txtP.Text(1)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox53.Text = Me.txtP.Text(2)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox54.Text = Me.txtP.Text(3)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox55.Text = Me.txtP.Text(4)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox56.Text = Me.txtP.Text(5)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox57.Text = Me.txtP.Text(6)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox58.Text = Me.txtP.Text(7)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox59.Text = Me.txtP.Text(8)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox60.Text = Me.txtP.Text(9)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox61.Text = Me.txtP.Text(10)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox62.Text = Me.txtP.Text(11)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox63.Text = Me.txtP.Text(12)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox64.Text = Me.txtP.Text(13)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox65.Text = Me.txtP.Text(14)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox66.Text = Me.txtP.Text(15)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox67.Text = Me.txtP.Text(16)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox68.Text = Me.txtP.Text(17)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox69.Text = Me.txtP.Text(18)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
-                    If zb <> 0 Then
+                    If passwordLeft <> 0 Then
                         Me.TextBox70.Text = Me.txtP.Text(19)
-                        zb -= 1
+                        passwordLeft -= 1
                     End If
 
                     x1a = 1
@@ -363,13 +332,9 @@ Partial Public Class CreateSecProfile
                         x1z = Integer.Parse(Me.TextBox26.Text)
                     End If
 
-                    na = ""
-                    nb = ""
-                    nc = ""
-                    nd = ""
-                    nb1 = ""
-                    nb2 = ""
-                    nd2 = ""
+                    joined = ""
+                    encodedMobile = ""
+                    encodedName = ""
                     Dim nb3 As String = "aa"
                     If Me.TextBox1.Text <> "" Then
                         Me.ComboBox1.Text = Me.TextBox1.Text
@@ -385,10 +350,10 @@ Partial Public Class CreateSecProfile
 
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = xy * 313
+                        Me.BqetbdfTextBox.Text = userId * 313
 
-                        nb = nb1 & "" & Me.VfvfTextBox.Text
-                        nb1 = nb.ToString()
+                        joined = encodedName & "" & Me.VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     If Me.TextBox2.Text <> "" Then
@@ -404,10 +369,10 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
 
-                        nb = nb1 & "" & Me.VfvfTextBox.Text
-                        nb1 = nb.ToString()
+                        joined = encodedName & "" & Me.VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     If Me.TextBox3.Text <> "" Then
@@ -423,10 +388,10 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
 
-                        nb = nb1 & "" & Me.VfvfTextBox.Text
-                        nb1 = nb.ToString()
+                        joined = encodedName & "" & Me.VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     If Me.TextBox4.Text <> "" Then
@@ -442,10 +407,10 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
 
-                        nb = nb1 & "" & Me.VfvfTextBox.Text
-                        nb1 = nb.ToString()
+                        joined = encodedName & "" & Me.VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     If Me.TextBox5.Text <> "" Then
@@ -461,10 +426,10 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
 
-                        nb = nb1 & "" & Me.VfvfTextBox.Text
-                        nb1 = nb.ToString()
+                        joined = encodedName & "" & Me.VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     If Me.TextBox6.Text <> "" Then
@@ -480,10 +445,10 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
 
-                        nb = nb1 & "" & Me.VfvfTextBox.Text
-                        nb1 = nb.ToString()
+                        joined = encodedName & "" & Me.VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     If Me.TextBox7.Text <> "" Then
@@ -499,10 +464,10 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
 
-                        nb = nb1 & "" & Me.VfvfTextBox.Text
-                        nb1 = nb.ToString()
+                        joined = encodedName & "" & Me.VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     If Me.TextBox8.Text <> "" Then
@@ -518,10 +483,10 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
 
-                        nb = nb1 & "" & Me.VfvfTextBox.Text
-                        nb1 = nb.ToString()
+                        joined = encodedName & "" & Me.VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     If Me.TextBox9.Text <> "" Then
@@ -537,10 +502,10 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
 
-                        nb = nb1 & "" & Me.VfvfTextBox.Text
-                        nb1 = nb.ToString()
+                        joined = encodedName & "" & Me.VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     If Me.TextBox10.Text <> "" Then
@@ -556,10 +521,10 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
 
-                        nb = nb1 & "" & Me.VfvfTextBox.Text
-                        nb1 = nb.ToString()
+                        joined = encodedName & "" & Me.VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     If Me.TextBox51.Text <> "" Then
@@ -575,8 +540,8 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
-                        Me.JdbjfbsdjfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 13 * 97
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
+                        Me.JdbjfbsdjfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 13 * 97
                     End If
 
                     If Me.TextBox52.Text <> "" Then
@@ -592,38 +557,35 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     Me.VCFSBindingSource.AddNew()
-                    Me.VfvfTextBox.Text = nb1.ToString()
+                    Me.VfvfTextBox.Text = encodedName.ToString()
                     Me.VeggvdTextBox.Text = "vhdvhvhdvhdcjbjbdv"
 
-                    nc = ""
-                    xc1 = "0"
-                    For xb = xc1 To Me.TextBox72.TextLength() - 1
-                        nf2 = Me.TextBox72.Text(xb)
-                        If nf2 = " " Then
-                            nxc2 = nc & " "
-                            nc = nxc2
+                    encodedMobile = ""
+                    For index = 0 To Me.TextBox72.TextLength() - 1
+                        currentChar = Me.TextBox72.Text(index)
+                        If currentChar = " " Then
+                            encodedMobile = encodedMobile & " "
                         Else
-                            Me.ComboBox4.Text = nf2
-                            xj2 = CInt(Me.VndoveTextBox.Text)
-                            xk2 = xj2 / 7
-                            nw2 = Me.ComboBox4.SelectedValue
-                            nx2 = nw2.Chars(xb)
-                            nxc2 = nc & "" & nx2
-                            nc = nxc2
+                            Me.ComboBox4.Text = currentChar
+                            number = CInt(Me.VndoveTextBox.Text)
+                            scaledNumber = number / 7
+                            mobileMap = Me.ComboBox4.SelectedValue
+                            mappedMobileChar = mobileMap.Chars(index)
+                            encodedMobile = encodedMobile & "" & mappedMobileChar
                         End If
                     Next
 
-                    xj2 = CInt(Me.ComboBox3.SelectedValue)
-                    xk2 = xj2 * 11 * 213
+                    number = CInt(Me.ComboBox3.SelectedValue)
+                    scaledNumber = number * 11 * 213
                     Me.VCFSBindingSource.AddNew()
-                    Me.VfvfTextBox.Text = "!*^D*Ehv9." & xk2 & ".?##bfg" & nc & "*E%%%%56!5*&("
+                    Me.VfvfTextBox.Text = "!*^D*Ehv9." & scaledNumber & ".?##bfg" & encodedMobile & "*E%%%%56!5*&("
                     Me.VeggvdTextBox.Text = "GSteogivbfvvdivs"
-                    Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * xj2 * 3 * 71
-                    Me.BdvdshvhTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 19247
+                    Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * number * 3 * 71
+                    Me.BdvdshvhTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 19247
 
                     If Me.TextBox53.Text <> "" Then
                         Me.ComboBox1.Text = Me.TextBox53.Text
@@ -638,7 +600,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox54.Text <> "" Then
@@ -654,7 +616,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox55.Text <> "" Then
@@ -670,7 +632,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox56.Text <> "" Then
@@ -686,7 +648,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox57.Text <> "" Then
@@ -702,7 +664,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox58.Text <> "" Then
@@ -718,7 +680,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox59.Text <> "" Then
@@ -734,7 +696,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox60.Text <> "" Then
@@ -750,7 +712,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox61.Text <> "" Then
@@ -766,7 +728,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox62.Text <> "" Then
@@ -782,7 +744,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox63.Text <> "" Then
@@ -798,7 +760,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox64.Text <> "" Then
@@ -814,7 +776,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox65.Text <> "" Then
@@ -830,7 +792,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox66.Text <> "" Then
@@ -846,7 +808,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox67.Text <> "" Then
@@ -862,7 +824,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox68.Text <> "" Then
@@ -878,7 +840,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox69.Text <> "" Then
@@ -894,7 +856,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     If Me.TextBox70.Text <> "" Then
@@ -910,7 +872,7 @@ Partial Public Class CreateSecProfile
                         xy2 = xe2 * xq2 - 25
                         Me.VCFSBindingSource.AddNew()
                         Me.VfvfTextBox.Text = "#t7vd(bgd^" & xy2 & "" & nh2 & "fdhjhfjgh" & nxc2 & "" & xe2 + xq2 & "bicgwg"
-                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * xy * 3 * 71
+                        Me.BqetbdfTextBox.Text = Me.DsvbsbgTextBox.Text * userId * 3 * 71
                     End If
 
                     Me.Validate()
