@@ -27,29 +27,23 @@ Partial Public Class AddBankAc
                         MsgBox("PIN should be at least 4 characters")
                         Exit Sub
                     End If
-                    Dim x As Integer
-                    Dim jjj As String
-                    Dim sp As String
-                    Dim j As String
-                    Dim string3 As String
-                    Dim tgmd As String
-                    Dim string5 As String
-                    Dim string7 As String
-                    Dim spc As String
-                    Dim kkk As String
-                    Dim stringtext As String
-                    Dim string6 As String
-                    Dim string4 As String
-                    Dim i As Double
-                    Dim qq As Double
-                    Dim qao As Double
+                    Dim hitfg As Integer
+                    Dim joined As String
+                    Dim encodedName As String
+                    Dim currentChar As String
+                    Dim encodedProfilePassword As String
+                    Dim passwordMap As String
+                    Dim mappedPasswordChar As String
+                    Dim nameLeft As Double
+                    Dim passwordLeft As Double
+                    Dim profilePasswordLength As Double
 
-                    i = txtName.TextLength
-                    qq = txtP.TextLength
-                    qao = TextBox72.TextLength
-                    En6gepTextBox.Text = i * 513
-                    DbjfbjdsfTextBox.Text = qq * 817
-                    CsacoTextBox.Text = qao * 916
+                    nameLeft = txtName.TextLength
+                    passwordLeft = txtP.TextLength
+                    profilePasswordLength = TextBox72.TextLength
+                    En6gepTextBox.Text = nameLeft * 513
+                    DbjfbjdsfTextBox.Text = passwordLeft * 817
+                    CsacoTextBox.Text = profilePasswordLength * 916
 
                     Me.Validate()
                     Me.GPT1257jwpsenBindingSource.EndEdit()
@@ -57,8 +51,8 @@ Partial Public Class AddBankAc
                     Me.GPT1257jwpsenTableAdapter.Update(Me.BVFngDataSet.GPT1257jwpsen)
                     Dim acLen As Integer
                     Dim pos As Integer
-                    Dim tre As Integer
-                    Dim un As Integer
+                    Dim number As Integer
+                    Dim scaledNumber As Integer
                     Dim ew As Integer
                     Dim rt As Integer
                     Dim yu As Integer
@@ -91,61 +85,61 @@ Partial Public Class AddBankAc
                     Dim bery As Integer
 
 
-                    Dim y1 As Integer = Integer.Parse(Dhek78bnIDTextBox.Text)
+                    Dim userId As Integer = Integer.Parse(Dhek78bnIDTextBox.Text)
                     For Each box As TextBox In {TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, TextBox6, TextBox7, TextBox8, TextBox9, TextBox10,
                                                 TextBox51, TextBox52, TextBox53, TextBox54, TextBox55, TextBox56, TextBox57, TextBox58, TextBox59, TextBox60,
                                                 TextBox61, TextBox62, TextBox63, TextBox64, TextBox65, TextBox66, TextBox67, TextBox68, TextBox69, TextBox70}
                         box.Text = ""
                     Next
                     ''genralisation to 10
-                    If i <> 0 Then
+                    If nameLeft <> 0 Then
                         TextBox1.Text = txtName.Text.Chars(0)
-                        i = i - 1
+                        nameLeft = nameLeft - 1
                     End If
 
-                    If i <> 0 Then
+                    If nameLeft <> 0 Then
                         TextBox2.Text = txtName.Text.Chars(1)
-                        i = i - 1
+                        nameLeft = nameLeft - 1
                     End If
 
-                    If i <> 0 Then
+                    If nameLeft <> 0 Then
                         TextBox3.Text = txtName.Text.Chars(2)
-                        i = i - 1
+                        nameLeft = nameLeft - 1
                     End If
 
-                    If i <> 0 Then
+                    If nameLeft <> 0 Then
                         TextBox4.Text = txtName.Text.Chars(3)
-                        i = i - 1
+                        nameLeft = nameLeft - 1
                     End If
 
-                    If i <> 0 Then
+                    If nameLeft <> 0 Then
                         TextBox5.Text = txtName.Text.Chars(4)
-                        i = i - 1
+                        nameLeft = nameLeft - 1
                     End If
 
-                    If i <> 0 Then
+                    If nameLeft <> 0 Then
                         TextBox6.Text = txtName.Text.Chars(5)
-                        i = i - 1
+                        nameLeft = nameLeft - 1
                     End If
 
-                    If i <> 0 Then
+                    If nameLeft <> 0 Then
                         TextBox7.Text = txtName.Text.Chars(6)
-                        i = i - 1
+                        nameLeft = nameLeft - 1
                     End If
 
-                    If i <> 0 Then
+                    If nameLeft <> 0 Then
                         TextBox8.Text = txtName.Text.Chars(7)
-                        i = i - 1
+                        nameLeft = nameLeft - 1
                     End If
 
-                    If i <> 0 Then
+                    If nameLeft <> 0 Then
                         TextBox9.Text = txtName.Text.Chars(8)
-                        i = i - 1
+                        nameLeft = nameLeft - 1
                     End If
 
-                    If i <> 0 Then
+                    If nameLeft <> 0 Then
                         TextBox10.Text = txtName.Text.Chars(9)
-                        i = i - 1
+                        nameLeft = nameLeft - 1
                     End If
 
 
@@ -157,108 +151,108 @@ Partial Public Class AddBankAc
 
                     ''genralisation to 20 of bank a/c
                     '' password
-                    qq = txtP.TextLength
+                    passwordLeft = txtP.TextLength
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox51.Text = txtP.Text.Chars(0)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox52.Text = txtP.Text.Chars(1)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox53.Text = txtP.Text.Chars(2)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox54.Text = txtP.Text.Chars(3)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox55.Text = txtP.Text.Chars(4)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox56.Text = txtP.Text.Chars(5)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox57.Text = txtP.Text.Chars(6)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox58.Text = txtP.Text.Chars(7)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox59.Text = txtP.Text.Chars(8)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox60.Text = txtP.Text.Chars(9)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
                     ''next 10 p
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox61.Text = txtP.Text.Chars(10)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox62.Text = txtP.Text.Chars(11)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox63.Text = txtP.Text.Chars(12)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox64.Text = txtP.Text.Chars(13)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox65.Text = txtP.Text.Chars(14)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox66.Text = txtP.Text.Chars(15)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox67.Text = txtP.Text.Chars(16)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox68.Text = txtP.Text.Chars(17)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox69.Text = txtP.Text.Chars(18)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
-                    If qq <> 0 Then
+                    If passwordLeft <> 0 Then
                         TextBox70.Text = txtP.Text.Chars(19)
-                        qq = qq - 1
+                        passwordLeft = passwordLeft - 1
                     End If
 
                     ''' genelisation of billwise tap
@@ -427,14 +421,9 @@ Partial Public Class AddBankAc
                     End If
 
 
-                    x = Integer.Parse(HitfgTextBox.Text)
-                    jjj = ""
-                    sp = ""
-                    j = ""
-                    string3 = ""
-                    tgmd = ""
-                    string5 = ""
-                    string7 = ""
+                    hitfg = Integer.Parse(HitfgTextBox.Text)
+                    joined = ""
+                    encodedName = ""
 
                     '' account holder name
                     '' for bank 1
@@ -446,7 +435,7 @@ Partial Public Class AddBankAc
                     Dim f As Integer
                     Dim re As Integer
                     Dim qw As Integer
-                    Dim ytrbhrb As Integer
+                    Dim dsvbsbg As Integer
                     If (TextBox1.Text = "") = False Then
                         ComboBox4.Text = TextBox1.Text
                         qw = Integer.Parse(VevieTextBox.Text)
@@ -461,11 +450,11 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd" & temp & "" & f & "" & g & "" & uth & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
-                        ytrbhrb = Integer.Parse(DsvbsbgTextBox.Text)
-                        QehiwfheTextBox.Text = ytrbhrb * y1 * x * 2113
-                        sp = tgmd & "" & VfvfTextBox.Text
-                        tgmd = sp.ToString()
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
+                        dsvbsbg = Integer.Parse(DsvbsbgTextBox.Text)
+                        QehiwfheTextBox.Text = dsvbsbg * userId * hitfg * 2113
+                        joined = encodedName & "" & VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     '' account holder name
@@ -484,9 +473,9 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
-                        sp = tgmd & "" & VfvfTextBox.Text
-                        tgmd = sp.ToString()
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
+                        joined = encodedName & "" & VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     '' account holder name
@@ -506,7 +495,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
                         ComboBox1.Text = TextBox12.Text
                         qw = Integer.Parse(VevieTextBox.Text)
                         re = qw / 3
@@ -520,7 +509,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                         ComboBox1.Text = TextBox13.Text
                         qw = Integer.Parse(VevieTextBox.Text)
@@ -535,7 +524,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                         ComboBox1.Text = TextBox14.Text
                         qw = Integer.Parse(VevieTextBox.Text)
@@ -550,7 +539,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -570,9 +559,9 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(b" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
-                        sp = tgmd & "" & VfvfTextBox.Text
-                        tgmd = sp.ToString()
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
+                        joined = encodedName & "" & VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     If (TextBox4.Text = "") = False Then
@@ -589,9 +578,9 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bg" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
-                        sp = tgmd & "" & VfvfTextBox.Text
-                        tgmd = sp.ToString()
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
+                        joined = encodedName & "" & VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     If (TextBox5.Text = "") = False Then
@@ -608,9 +597,9 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
-                        sp = tgmd & "" & VfvfTextBox.Text
-                        tgmd = sp.ToString()
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
+                        joined = encodedName & "" & VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     If (TextBox6.Text = "") = False Then
@@ -627,9 +616,9 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
-                        sp = tgmd & "" & VfvfTextBox.Text
-                        tgmd = sp.ToString()
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
+                        joined = encodedName & "" & VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
                     If (TextBox7.Text = "") = False Then
                         ComboBox4.Text = TextBox7.Text
@@ -645,9 +634,9 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^s" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
-                        sp = tgmd & "" & VfvfTextBox.Text
-                        tgmd = sp.ToString()
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
+                        joined = encodedName & "" & VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     If (TextBox8.Text = "") = False Then
@@ -664,9 +653,9 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^dw" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
-                        sp = tgmd & "" & VfvfTextBox.Text
-                        tgmd = sp.ToString()
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
+                        joined = encodedName & "" & VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     If (TextBox9.Text = "") = False Then
@@ -683,9 +672,9 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^vde" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
-                        sp = tgmd & "" & VfvfTextBox.Text
-                        tgmd = sp.ToString()
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
+                        joined = encodedName & "" & VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     If (TextBox10.Text = "") = False Then
@@ -702,9 +691,9 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^mfed" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
-                        sp = tgmd & "" & VfvfTextBox.Text
-                        tgmd = sp.ToString()
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
+                        joined = encodedName & "" & VfvfTextBox.Text
+                        encodedName = joined.ToString()
                     End If
 
                     '' bank 5
@@ -722,7 +711,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(^" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -740,31 +729,29 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(^b" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
                     ''transaction name
 
                     VCFSBindingSource.AddNew()
-                    VfvfTextBox.Text = tgmd.ToString()
+                    VfvfTextBox.Text = encodedName
                     VeggvdTextBox.Text = "dsbdshfvdshfvcsdffdfdf"
 
-                    kkk = ""
+                    encodedProfilePassword = ""
                     acLen = TextBox72.TextLength
-                    For pos = CInt("0") To acLen - 1
-                        spc = TextBox72.Text.Chars(pos)
-                        If (spc = " ") Then
-                            stringtext = kkk + " "
-                            kkk = stringtext
+                    For pos = 0 To acLen - 1
+                        currentChar = TextBox72.Text.Chars(pos)
+                        If (currentChar = " ") Then
+                            encodedProfilePassword = encodedProfilePassword + " "
                         Else
-                            ComboBox4.Text = spc
-                            tre = CInt(VevieTextBox.Text)
-                            un = tre / 3
-                            string6 = ComboBox4.SelectedValue
-                            string4 = string6.Chars(un)
-                            stringtext = kkk + "" + string4
-                            kkk = stringtext
+                            ComboBox4.Text = currentChar
+                            number = CInt(VevieTextBox.Text)
+                            scaledNumber = number / 3
+                            passwordMap = ComboBox4.SelectedValue
+                            mappedPasswordChar = passwordMap.Chars(scaledNumber)
+                            encodedProfilePassword = encodedProfilePassword + "" + mappedPasswordChar
 
                         End If
                     Next
@@ -772,13 +759,13 @@ Partial Public Class AddBankAc
 
                     ''bank ac part
                     ''20 billwise for
-                    tre = ComboBox3.SelectedValue
-                    un = tre * 11 * 213
+                    number = ComboBox3.SelectedValue
+                    scaledNumber = number * 11 * 213
 
                     VCFSBindingSource.AddNew()
-                    VfvfTextBox.Text = "!*^D*Ehv9." & kkk & ".?##bfg" & un & "*E%%%%56!5*&("
+                    VfvfTextBox.Text = "!*^D*Ehv9." & encodedProfilePassword & ".?##bfg" & scaledNumber & "*E%%%%56!5*&("
                     VeggvdTextBox.Text = "GSteogivbfvvdivs"
-                    BqetbdfTextBox.Text = (DsvbsbgTextBox.Text) * y1 * 3 * 71
+                    BqetbdfTextBox.Text = (DsvbsbgTextBox.Text) * userId * 3 * 71
 
 
                     If (TextBox53.Text = "") = False Then
@@ -795,7 +782,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(^bg" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -813,7 +800,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(^bgd" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -831,7 +818,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(^bgds" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -849,7 +836,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^pe" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -867,7 +854,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^cai" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -885,7 +872,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^kbce" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -903,7 +890,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^vwefw" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -921,7 +908,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^ltdfss" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -939,7 +926,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^lwdsfss" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -957,7 +944,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^qsedwsws" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -975,7 +962,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^bewfsddes" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -993,7 +980,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^kexwadwdfe" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -1011,7 +998,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^ashebbfjfbj" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -1029,7 +1016,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^vwedsdsdsdds" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -1047,7 +1034,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^podsnesdqsedl" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -1065,7 +1052,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^podsnesdqsedlw" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -1083,7 +1070,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^podsnesdqsedles" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
@@ -1101,7 +1088,7 @@ Partial Public Class AddBankAc
 
                         VCFSBindingSource.AddNew()
                         VfvfTextBox.Text = "#t7vd(bgd^podsnesdqsedlqas" & temp & "" & uth & "" & g & "fdhjhfjgh" & gos & "" & f + b1 & "bicgwg"
-                        BqetbdfTextBox.Text = y1 * x * (191 + f)
+                        BqetbdfTextBox.Text = userId * hitfg * (191 + f)
 
                     End If
 
