@@ -21,89 +21,82 @@ Partial Public Class AddBankAc
             End If
 
 
-            Dim remainder As Integer
+            Dim hitfg As Integer
 
-            Dim strName As String = Nothing
-            Dim w As String = Nothing
-            Dim f As String = Nothing
-            Dim huj As String = Nothing
-            Dim lgs As String = Nothing
-            Dim Ltkn As String = Nothing
-            Dim lgp As String = Nothing
-            Dim max As Double
-            Dim m As Double
-            Dim n As Double
-            Dim yu As String
+            Dim encodedName As String = Nothing
+            Dim joined As String = Nothing
+            Dim nameLeft As Double
+            Dim passwordLeft As Double
+            Dim profilePasswordLength As Double
 
-            max = txtName.TextLength
-            m = txtP.TextLength
-            n = TextBox72.TextLength
-            En6gepTextBox.Text = max * 513
-            DbjfbjdsfTextBox.Text = m * 817
-            CsacoTextBox.Text = n * 916
+            nameLeft = txtName.TextLength
+            passwordLeft = txtP.TextLength
+            profilePasswordLength = TextBox72.TextLength
+            En6gepTextBox.Text = nameLeft * 513
+            DbjfbjdsfTextBox.Text = passwordLeft * 817
+            CsacoTextBox.Text = profilePasswordLength * 916
 
             Validate()
             Me.GPT1257jwpsenBindingSource.EndEdit()
             Me.GPT1257jwpsenTableAdapter.Update(Me.BVFngDataSet.GPT1257jwpsen)
 
 
-            yu = Dhek78bnIDTextBox.Text
-            Dim uyt As Integer
-            uyt = Integer.Parse(yu)
+            Dim userId As Integer
+            userId = Integer.Parse(Dhek78bnIDTextBox.Text)
 
             For Each box As TextBox In {TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, TextBox6, TextBox7, TextBox8, TextBox9, TextBox10,
                                         TextBox51, TextBox52, TextBox53, TextBox54, TextBox55, TextBox56, TextBox57, TextBox58, TextBox59, TextBox60,
                                         TextBox61, TextBox62, TextBox63, TextBox64, TextBox65, TextBox66, TextBox67, TextBox68, TextBox69, TextBox70}
                 box.Text = ""
             Next
-            If max <> 0.0 Then
+            If nameLeft <> 0.0 Then
                 TextBox1.Text = txtName.Text(0)
-                max = max - 1
+                nameLeft = nameLeft - 1
             End If
 
-            If max <> 0.0 Then
+            If nameLeft <> 0.0 Then
                 TextBox2.Text = txtName.Text(1)
-                max = max - 1
+                nameLeft = nameLeft - 1
             End If
 
-            If max <> 0.0 Then
+            If nameLeft <> 0.0 Then
                 TextBox3.Text = txtName.Text(2)
-                max = max - 1
+                nameLeft = nameLeft - 1
             End If
 
-            If max <> 0.0 Then
+            If nameLeft <> 0.0 Then
                 TextBox4.Text = txtName.Text(3)
-                max = max - 1
+                nameLeft = nameLeft - 1
             End If
 
-            If max <> 0.0 Then
+            If nameLeft <> 0.0 Then
                 TextBox5.Text = txtName.Text(4)
-                max = max - 1
+                nameLeft = nameLeft - 1
             End If
 
-            If max <> 0.0 Then
+            If nameLeft <> 0.0 Then
                 TextBox6.Text = txtName.Text(5)
-                max = max - 1
+                nameLeft = nameLeft - 1
             End If
 
-            If max <> 0.0 Then
+            If nameLeft <> 0.0 Then
                 TextBox7.Text = txtName.Text(6)
-                max = max - 1
+                nameLeft = nameLeft - 1
             End If
 
-            If max <> 0.0 Then
+            If nameLeft <> 0.0 Then
                 TextBox8.Text = txtName.Text(7)
-                max = max - 1
+                nameLeft = nameLeft - 1
             End If
 
-            If max <> 0.0 Then
+            If nameLeft <> 0.0 Then
                 TextBox9.Text = txtName.Text(8)
-                max = max - 1
+                nameLeft = nameLeft - 1
             End If
 
-            If max <> 0.0 Then
+            If nameLeft <> 0.0 Then
                 TextBox10.Text = txtName.Text(9)
-                max = max - 1
+                nameLeft = nameLeft - 1
             End If
 
 
@@ -113,106 +106,106 @@ Partial Public Class AddBankAc
             TextBox14.Text = TextBox73.Text(3)
 
 
-            m = txtP.TextLength
+            passwordLeft = txtP.TextLength
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox51.Text = txtP.Text(0)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox52.Text = txtP.Text(1)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox53.Text = txtP.Text(2)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox54.Text = txtP.Text(3)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox55.Text = txtP.Text(4)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox56.Text = txtP.Text(5)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox57.Text = txtP.Text(6)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox58.Text = txtP.Text(7)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox59.Text = txtP.Text(8)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox60.Text = txtP.Text(9)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox61.Text = txtP.Text(10)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox62.Text = txtP.Text(11)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox63.Text = txtP.Text(12)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox64.Text = txtP.Text(13)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox65.Text = txtP.Text(14)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox66.Text = txtP.Text(15)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox67.Text = txtP.Text(16)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox68.Text = txtP.Text(17)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox69.Text = txtP.Text(18)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
-            If m <> 0.0 Then
+            If passwordLeft <> 0.0 Then
                 TextBox70.Text = txtP.Text(19)
-                m = m - 1
+                passwordLeft = passwordLeft - 1
             End If
 
             Dim dfs As Integer
@@ -389,14 +382,9 @@ Partial Public Class AddBankAc
                 pa8 = Integer.Parse(TextBox26.Text)
             End If
 
-            remainder = Integer.Parse(HitfgTextBox.Text)
-            strName = ""
-            w = ""
-            f = ""
-            huj = ""
-            lgs = ""
-            Ltkn = ""
-            lgp = ""
+            hitfg = Integer.Parse(HitfgTextBox.Text)
+            encodedName = ""
+            joined = ""
             Dim etvue As String
             etvue = "aa"
 
@@ -405,7 +393,7 @@ Partial Public Class AddBankAc
             Dim didhvid As Integer
             Dim number As String
             Dim olaohv As Integer
-            Dim ntwawn As Integer
+            Dim dsvbsbg As Integer
             Dim auhnjuey As Integer
             Dim dhvid As Integer
 
@@ -427,14 +415,14 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd" & etvue & "" & didhvid & "" & pavitr & "" & auhnjuey & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
-                ntwawn = Integer.Parse(DsvbsbgTextBox.Text)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
+                dsvbsbg = Integer.Parse(DsvbsbgTextBox.Text)
 
-                QehiwfheTextBox.Text = (ntwawn * uyt * remainder) * 2113
+                QehiwfheTextBox.Text = (dsvbsbg * userId * hitfg) * 2113
 
-                lgp = Ltkn + "" + VfvfTextBox.Text
+                joined = encodedName + "" + VfvfTextBox.Text
 
-                Ltkn = lgp.ToString()
+                encodedName = joined.ToString()
 
             End If
 
@@ -456,11 +444,11 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
-                lgp = Ltkn + "" + VfvfTextBox.Text
+                joined = encodedName + "" + VfvfTextBox.Text
 
-                Ltkn = lgp.ToString()
+                encodedName = joined.ToString()
 
             End If
 
@@ -482,7 +470,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
                 ComboBox1.Text = TextBox12.Text
                 vevie = Integer.Parse(VevieTextBox.Text)
@@ -501,7 +489,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
                 ComboBox1.Text = TextBox13.Text
                 vevie = Integer.Parse(VevieTextBox.Text)
@@ -521,7 +509,7 @@ Partial Public Class AddBankAc
                 VfvfTextBox.Text = "#t7vd(bgd^" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
                 ComboBox1.Text = TextBox14.Text
                 vevie = Integer.Parse(VevieTextBox.Text)
@@ -540,7 +528,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
             End If
 
 
@@ -562,11 +550,11 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(b" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
-                lgp = Ltkn + "" + VfvfTextBox.Text
+                joined = encodedName + "" + VfvfTextBox.Text
 
-                Ltkn = lgp.ToString()
+                encodedName = joined.ToString()
 
             End If
 
@@ -588,11 +576,11 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bg" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
-                lgp = Ltkn + "" + VfvfTextBox.Text
+                joined = encodedName + "" + VfvfTextBox.Text
 
-                Ltkn = lgp.ToString()
+                encodedName = joined.ToString()
 
             End If
 
@@ -614,11 +602,11 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
-                lgp = Ltkn + "" + VfvfTextBox.Text
+                joined = encodedName + "" + VfvfTextBox.Text
 
-                Ltkn = lgp.ToString()
+                encodedName = joined.ToString()
 
 
             End If
@@ -640,11 +628,11 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
-                lgp = Ltkn + "" + VfvfTextBox.Text
+                joined = encodedName + "" + VfvfTextBox.Text
 
-                Ltkn = lgp.ToString()
+                encodedName = joined.ToString()
 
 
             End If
@@ -666,11 +654,11 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^s" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
-                lgp = Ltkn + "" + VfvfTextBox.Text
+                joined = encodedName + "" + VfvfTextBox.Text
 
-                Ltkn = lgp.ToString()
+                encodedName = joined.ToString()
 
             End If
 
@@ -692,11 +680,11 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^dw" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
-                lgp = Ltkn + "" + VfvfTextBox.Text
+                joined = encodedName + "" + VfvfTextBox.Text
 
-                Ltkn = lgp.ToString()
+                encodedName = joined.ToString()
 
             End If
             If (TextBox9.Text <> "") Then
@@ -717,11 +705,11 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^vde" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
-                lgp = Ltkn + "" + VfvfTextBox.Text
+                joined = encodedName + "" + VfvfTextBox.Text
 
-                Ltkn = lgp.ToString()
+                encodedName = joined.ToString()
 
             End If
             If (TextBox10.Text <> "") Then
@@ -742,11 +730,11 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^mfed" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
-                lgp = Ltkn + "" + VfvfTextBox.Text
+                joined = encodedName + "" + VfvfTextBox.Text
 
-                Ltkn = lgp.ToString()
+                encodedName = joined.ToString()
 
             End If
             If (TextBox51.Text <> "") Then
@@ -767,7 +755,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(^" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox52.Text <> "") Then
@@ -788,19 +776,19 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(^b" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
             End If
 
 
             VCFSBindingSource.AddNew()
 
-            VfvfTextBox.Text = Ltkn.ToString()
+            VfvfTextBox.Text = encodedName
 
             VCFSBindingSource.AddNew()
 
             VfvfTextBox.Text = "!*^D*Ehv9..?##bfg*E%%%%56!5*&("
             VeggvdTextBox.Text = "GSteogivbfvvdivs"
-            BqetbdfTextBox.Text = ((DsvbsbgTextBox.Text * uyt) * 3) * 71
+            BqetbdfTextBox.Text = ((DsvbsbgTextBox.Text * userId) * 3) * 71
 
             If (TextBox53.Text <> "") Then
                 ComboBox4.Text = TextBox53.Text
@@ -820,7 +808,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(^bg" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox54.Text <> "") Then
@@ -841,7 +829,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(^bgd" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox55.Text <> "") Then
@@ -862,7 +850,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(^bgds" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox56.Text <> "") Then
@@ -883,7 +871,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^pe" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox57.Text <> "") Then
@@ -904,7 +892,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^cai" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox58.Text <> "") Then
@@ -925,7 +913,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^kbce" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox59.Text <> "") Then
@@ -946,7 +934,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^vwefw" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox60.Text <> "") Then
@@ -967,7 +955,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^ltdfss" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox61.Text <> "") Then
@@ -988,7 +976,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^lwdsfss" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox62.Text <> "") Then
@@ -1009,7 +997,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^qsedwsws" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox63.Text <> "") Then
@@ -1030,7 +1018,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^bewfsddes" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox64.Text <> "") Then
@@ -1051,7 +1039,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^kexwadwdfe" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox65.Text <> "") Then
@@ -1072,7 +1060,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^ashebbfjfbj" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox66.Text <> "") Then
@@ -1093,7 +1081,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^vwedsdsdsdds" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
 
@@ -1115,7 +1103,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^podsnesdqsedl" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox68.Text <> "") Then
@@ -1136,7 +1124,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^podsnesdqsedlw" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox69.Text <> "") Then
@@ -1157,7 +1145,7 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^podsnesdqsedles" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
             If (TextBox70.Text <> "") Then
@@ -1178,13 +1166,13 @@ Partial Public Class AddBankAc
 
                 VfvfTextBox.Text = "#t7vd(bgd^podsnesdqsedlqas" & etvue & "" & auhnjuey & "" & pavitr & "fdhjhfjgh" & number & "" & (didhvid + dhvid) & "bicgwg"
 
-                BqetbdfTextBox.Text = (uyt * remainder) * (191 + didhvid)
+                BqetbdfTextBox.Text = (userId * hitfg) * (191 + didhvid)
 
             End If
 
             Ejfg1elTextBox.Text = "2"
             WtgonvltgTextBox.Text = Dhek78bnIDTextBox.Text
-            Logefg5egTextBox.Text = TextBox176.Text.ToString()
+            Logefg5egTextBox.Text = TextBox176.Text
 
             Validate()
             Me.VCFSBindingSource.EndEdit()
