@@ -1,4 +1,3 @@
-Imports System.Data.SqlServerCe
 Partial Public Class Form3
     Inherits System.Windows.Forms.Form
 
