@@ -40,33 +40,23 @@ Partial Public Class CreateUser
         Dim e28 As Integer
         Dim e29 As Integer
         Dim e30 As Integer
-        Dim spare1 As String
         Dim joined As String
-        Dim spare2 As String
-        Dim spare3 As String
         Dim encodedName As String
-        Dim spare4 As String
-        Dim spare5 As String
         Dim paddedMobile As String
         Dim mappedValue As String = Nothing
 
 
         If txtP.TextLength > 6 Then
-            ' compare TextLength to length and branch accordingly
 
             If txtName.TextLength > 6 Then
-                ' compare TextLength to length and branch accordingly
 
                 If TextBox71.Text = txtP.Text Then
 
                     If TextBox72.TextLength > 6 Then
-                        ' compare TextLength to length and branch accordingly
 
                         If TextBox73.TextLength > 6 Then
-                            ' compare TextLength to length and branch accordingly
 
                             If TextBox30.TextLength > 6 Then
-                                ' compare TextLength to length and branch accordingly
 
                                 GPT1257jwpsenBindingSource.AddNew()
                                 BHLIfe5nkTextBox.Text = TextBox30.Text
@@ -80,7 +70,6 @@ Partial Public Class CreateUser
                                 Dim passwordLeft As Double = txtP.TextLength
                                 Dim mobileLength As Double = TextBox72.TextLength
                                 If mobileLength < 6 Then
-                                    ' compare TextLength to length and branch accordingly
                                     paddedMobile = TextBox72.Text + "egnvbcdjfbj"
                                     TextBox72.Text = paddedMobile.Substring(0, 8)
                                     mobileLength = 8
@@ -330,23 +319,18 @@ Partial Public Class CreateUser
                                 If IsNumeric(TextBox26.Text) = True Then
                                     e22 = Int32.Parse(TextBox26.Text)
                                 End If
-                                spare1 = ""
                                 joined = ""
-                                spare2 = ""
-                                spare3 = ""
                                 encodedName = ""
-                                spare4 = ""
-                                spare5 = ""
-                                Dim sb As String = "aa"
+                                Dim keyChar As String = "aa"
                                 If Me.TextBox1.Text <> "" Then
 
                                     Me.ComboBox1.Text = Me.TextBox1.Text
                                     Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                     Dim keyIndex As Integer = keyNumber / 3
                                     mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                    sb = mappedValue.Chars(keyIndex)
+                                    keyChar = mappedValue.Chars(keyIndex)
                                     Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                    Me.ComboBox2.Text = sb
+                                    Me.ComboBox2.Text = keyChar
                                     Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                     Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                     Dim product As Integer = factorA * factorB - 25
@@ -365,9 +349,9 @@ Partial Public Class CreateUser
                                     Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                     Dim keyIndex As Integer = keyNumber / 3
                                     mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                    sb = mappedValue.Chars(keyIndex)
+                                    keyChar = mappedValue.Chars(keyIndex)
                                     Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                    Me.ComboBox2.Text = sb
+                                    Me.ComboBox2.Text = keyChar
                                     Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                     Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                     Dim product As Integer = factorA * factorB - 25
@@ -386,9 +370,9 @@ Partial Public Class CreateUser
                                     Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                     Dim keyIndex As Integer = keyNumber / 3
                                     mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                    sb = mappedValue.Chars(keyIndex)
+                                    keyChar = mappedValue.Chars(keyIndex)
                                     Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                    Me.ComboBox2.Text = sb
+                                    Me.ComboBox2.Text = keyChar
                                     Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                     Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                     Dim product As Integer = factorA * factorB - 25
@@ -407,9 +391,9 @@ Partial Public Class CreateUser
                                     Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                     Dim keyIndex As Integer = keyNumber / 3
                                     mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                    sb = mappedValue.Chars(keyIndex)
+                                    keyChar = mappedValue.Chars(keyIndex)
                                     Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                    Me.ComboBox2.Text = sb
+                                    Me.ComboBox2.Text = keyChar
                                     Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                     Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                     Dim product As Integer = factorA * factorB - 25
@@ -428,9 +412,9 @@ Partial Public Class CreateUser
                                     Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                     Dim keyIndex As Integer = keyNumber / 3
                                     mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                    sb = mappedValue.Chars(keyIndex)
+                                    keyChar = mappedValue.Chars(keyIndex)
                                     Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                    Me.ComboBox2.Text = sb
+                                    Me.ComboBox2.Text = keyChar
                                     Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                     Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                     Dim product As Integer = factorA * factorB - 25
@@ -449,9 +433,9 @@ Partial Public Class CreateUser
                                     Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                     Dim keyIndex As Integer = keyNumber / 3
                                     mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                    sb = mappedValue.Chars(keyIndex)
+                                    keyChar = mappedValue.Chars(keyIndex)
                                     Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                    Me.ComboBox2.Text = sb
+                                    Me.ComboBox2.Text = keyChar
                                     Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                     Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                     Dim product As Integer = factorA * factorB - 25
@@ -470,9 +454,9 @@ Partial Public Class CreateUser
                                     Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                     Dim keyIndex As Integer = keyNumber / 3
                                     mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                    sb = mappedValue.Chars(keyIndex)
+                                    keyChar = mappedValue.Chars(keyIndex)
                                     Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                    Me.ComboBox2.Text = sb
+                                    Me.ComboBox2.Text = keyChar
                                     Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                     Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                     Dim product As Integer = factorA * factorB - 25
@@ -491,9 +475,9 @@ Partial Public Class CreateUser
                                     Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                     Dim keyIndex As Integer = keyNumber / 3
                                     mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                    sb = mappedValue.Chars(keyIndex)
+                                    keyChar = mappedValue.Chars(keyIndex)
                                     Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                    Me.ComboBox2.Text = sb
+                                    Me.ComboBox2.Text = keyChar
                                     Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                     Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                     Dim product As Integer = factorA * factorB - 25
@@ -512,9 +496,9 @@ Partial Public Class CreateUser
                                     Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                     Dim keyIndex As Integer = keyNumber / 3
                                     mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                    sb = mappedValue.Chars(keyIndex)
+                                    keyChar = mappedValue.Chars(keyIndex)
                                     Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                    Me.ComboBox2.Text = sb
+                                    Me.ComboBox2.Text = keyChar
                                     Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                     Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                     Dim product As Integer = factorA * factorB - 25
@@ -533,9 +517,9 @@ Partial Public Class CreateUser
                                     Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                     Dim keyIndex As Integer = keyNumber / 3
                                     mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                    sb = mappedValue.Chars(keyIndex)
+                                    keyChar = mappedValue.Chars(keyIndex)
                                     Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                    Me.ComboBox2.Text = sb
+                                    Me.ComboBox2.Text = keyChar
                                     Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                     Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                     Dim product As Integer = factorA * factorB - 25
@@ -556,9 +540,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -575,9 +559,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -628,9 +612,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -647,9 +631,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -666,9 +650,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -685,9 +669,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -704,9 +688,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -723,9 +707,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -742,9 +726,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -761,9 +745,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -780,9 +764,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -799,9 +783,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -818,9 +802,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -837,9 +821,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -856,9 +840,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -875,9 +859,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -894,9 +878,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -913,9 +897,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -932,9 +916,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
@@ -951,9 +935,9 @@ Partial Public Class CreateUser
                                         Dim keyNumber As Integer = Int32.Parse(VevieTextBox.Text)
                                         Dim keyIndex As Integer = keyNumber / 3
                                         mappedValue = Me.ComboBox1.SelectedValue.ToString
-                                        sb = mappedValue.Chars(keyIndex)
+                                        keyChar = mappedValue.Chars(keyIndex)
                                         Dim factorA As Integer = Int32.Parse(DidhvidTextBox.Text)
-                                        Me.ComboBox2.Text = sb
+                                        Me.ComboBox2.Text = keyChar
                                         Dim factorB As Integer = Int32.Parse(DidhvidTextBox.Text)
                                         Dim mappedValue2 As String = Me.ComboBox1.SelectedValue.ToString
                                         Dim product As Integer = factorA * factorB - 25
